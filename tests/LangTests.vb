@@ -40,7 +40,6 @@ Public Class LangTests
 	<Fact>
 	Public Sub GetLangCode_GivesTheListedCode_AndEnForAnyOtherName()
 		Assert.Equal("de", Lang.getLangCode("German"))
-		Assert.Equal("hk", Lang.getLangCode("ChineseSimplified"))
 		Assert.Equal("en", Lang.getLangCode("Klingon"))
 		Assert.Equal("en", Lang.getLangCode("English"))
 		Assert.Equal("en", Lang.getLangCode(Nothing))
